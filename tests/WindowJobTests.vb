@@ -50,9 +50,9 @@ Public Class WindowJobTests
         Assert.Equal("Basic", W.Read(Function() F.lblTool.Text))
     End Sub
 
-    ''' <summary>Opens the colour dialog from the swatch; picks a colour when one is given, and presses the button.</summary>
+    ''' <summary>Clicks the swatch; picks a colour in the dialog when one is given, and presses the button.</summary>
     Private Sub ColourDialog(button As String, Optional colour As Color? = Nothing)
-        Dim dialog = W.Modal(Sub() F.txtColour.PerformClick(),
+        Dim dialog = W.Modal(Sub() W.Raise(F.txtColour.TextBox, "OnClick"),
                              Sub(d)
                                  If colour.HasValue Then F.brickColor.Color = colour.Value
                                  Window.Press(d, button)
@@ -63,6 +63,7 @@ Public Class WindowJobTests
     <Fact>
     Public Sub PickedColourFillsTheSwatchAndIsSent()
         W.Show(F.TabPage7)
+        Assert.Equal(25, W.Read(Function() F.txtColour.TextBox.Width))
         Try
             ColourDialog("OK", Color.FromArgb(10, 120, 200))
             Assert.Equal(Color.FromArgb(10, 120, 200).ToArgb(), W.Read(Function() F.txtColour.BackColor).ToArgb())
