@@ -30,12 +30,11 @@ Public Class Window
         ui.SetApartmentState(ApartmentState.STA)
         ui.Start()
         Dim until = DateTime.Now.AddSeconds(60)
-        Do While Form Is Nothing OrElse Not Form.IsHandleCreated
+        Do While Form Is Nothing OrElse Not Form.IsHandleCreated OrElse Not Form.Visible
             If DateTime.Now > until Then Throw New TimeoutException("The main window did not open.")
             Thread.Sleep(100)
             Form = Application.OpenForms.OfType(Of frmBrick)().FirstOrDefault()
         Loop
-        Thread.Sleep(500)
     End Sub
 
     ''' <summary>Puts the folder that the build copies pbce.exe into on PATH, or takes it off.</summary>
@@ -123,10 +122,11 @@ Public Class Window
     ''' <summary>Clicks the dialog button with the given text.</summary>
     Friend Shared Sub Press(dialog As Form, text As String)
         Dim all As New List(Of Control) From {dialog}
-        For i = 0 To Integer.MaxValue
-            If i >= all.Count Then Exit For
+        Dim i = 0
+        Do While i < all.Count
             all.AddRange(all(i).Controls.Cast(Of Control)())
-        Next
+            i += 1
+        Loop
         all.OfType(Of Button)().First(Function(b) b.Text = text).PerformClick()
     End Sub
 
