@@ -56,9 +56,9 @@ Partial Public Class frmBrick
         ' and the warning keeps its last state.
         If IsNumeric(txtBrickWide.Text) = True And IsNumeric(txtBrickLong.Text) = True Then
             ' Warn when the footprint is over 50 studs. 5 x 10 = 50 leaves the warning hidden, and
-            ' 6 x 9 = 54 shows it. CInt rounds decimal text first, so "7.6" x "7" counts as 8 x 7
-            ' = 56.
-            If CInt(txtBrickWide.Text) * CInt(txtBrickLong.Text) > 50 Then
+            ' 6 x 9 = 54 shows it. Each size is rounded as CInt would first, so "7.6" x "7" counts
+            ' as 8 x 7 = 56. Doubles keep a size such as "9e9" from overflowing.
+            If Math.Round(CDbl(txtBrickWide.Text)) * Math.Round(CDbl(txtBrickLong.Text)) > 50 Then
                 brickWarning.Visible = True
             Else
                 brickWarning.Visible = False
@@ -80,8 +80,13 @@ Partial Public Class frmBrick
 
             ' The text is known to be numeric, so the implicit conversion rounds to a whole
             ' number. "3.7" becomes 4.
-            strBrickWide = txtBrickWide.Text
-            strBrickLong = txtBrickLong.Text
+            Try
+                strBrickWide = txtBrickWide.Text
+                strBrickLong = txtBrickLong.Text
+            Catch ex As OverflowException
+                MsgBox("There was an error creating this component." & vbNewLine & vbNewLine & "The error was: " & ex.Message)
+                Exit Sub
+            End Try
 
             ' Zero or negative sizes are raised to 1. The corrected value is written back so the
             ' box matches what is sent. That write also raises TextChanged, which re-checks the
@@ -162,7 +167,7 @@ Partial Public Class frmBrick
     ''' </summary>
     Private Sub checkSlopeWarning()
         If IsNumeric(txtSlopeWide.Text) = True And IsNumeric(txtSlopeLong.Text) = True Then
-            If CInt(txtSlopeWide.Text) * CInt(txtSlopeLong.Text) > 50 Then
+            If Math.Round(CDbl(txtSlopeWide.Text)) * Math.Round(CDbl(txtSlopeLong.Text)) > 50 Then
                 slopeWarning.Visible = True
             Else
                 slopeWarning.Visible = False
@@ -181,8 +186,13 @@ Partial Public Class frmBrick
             Dim strSlopeLength As Integer
             Dim strSlopeWidth As Integer
 
-            strSlopeWidth = txtSlopeWide.Text
-            strSlopeLength = txtSlopeLong.Text
+            Try
+                strSlopeWidth = txtSlopeWide.Text
+                strSlopeLength = txtSlopeLong.Text
+            Catch ex As OverflowException
+                MsgBox("There was an error creating this component." & vbNewLine & vbNewLine & "The error was: " & ex.Message)
+                Exit Sub
+            End Try
 
             If strSlopeWidth < 1 Then
                 strSlopeWidth = 1
@@ -220,8 +230,13 @@ Partial Public Class frmBrick
             Dim strSlopeLength As Integer
             Dim strSlopeWidth As Integer
 
-            strSlopeWidth = txtInvSlopeWide.Text
-            strSlopeLength = txtInvSlopeLong.Text
+            Try
+                strSlopeWidth = txtInvSlopeWide.Text
+                strSlopeLength = txtInvSlopeLong.Text
+            Catch ex As OverflowException
+                MsgBox("There was an error creating this component." & vbNewLine & vbNewLine & "The error was: " & ex.Message)
+                Exit Sub
+            End Try
 
             If strSlopeWidth < 1 Then
                 strSlopeWidth = 1
@@ -286,7 +301,7 @@ Partial Public Class frmBrick
     ''' </summary>
     Private Sub checkInvSlopeWarning()
         If IsNumeric(txtInvSlopeWide.Text) = True And IsNumeric(txtInvSlopeLong.Text) = True Then
-            If CInt(txtInvSlopeWide.Text) * CInt(txtInvSlopeLong.Text) > 50 Then
+            If Math.Round(CDbl(txtInvSlopeWide.Text)) * Math.Round(CDbl(txtInvSlopeLong.Text)) > 50 Then
                 invSlopeWarning.Visible = True
             Else
                 invSlopeWarning.Visible = False
@@ -304,8 +319,13 @@ Partial Public Class frmBrick
             Dim strPlateWide As Integer
             Dim blnSmooth As Boolean
 
-            strPlateWide = txtPlateWide.Text
-            strPlateLong = txtPlateLong.Text
+            Try
+                strPlateWide = txtPlateWide.Text
+                strPlateLong = txtPlateLong.Text
+            Catch ex As OverflowException
+                MsgBox("There was an error creating this component." & vbNewLine & vbNewLine & "The error was: " & ex.Message)
+                Exit Sub
+            End Try
 
             If strPlateWide < 1 Then
                 strPlateWide = 1
@@ -381,7 +401,7 @@ Partial Public Class frmBrick
     ''' </summary>
     Private Sub checkPlateWarning()
         If IsNumeric(txtPlateWide.Text) = True And IsNumeric(txtPlateLong.Text) = True Then
-            If CInt(txtPlateWide.Text) * CInt(txtPlateLong.Text) > 50 Then
+            If Math.Round(CDbl(txtPlateWide.Text)) * Math.Round(CDbl(txtPlateLong.Text)) > 50 Then
                 plateWarning.Visible = True
             Else
                 plateWarning.Visible = False

@@ -13,8 +13,13 @@ Partial Public Class frmBrick
             Dim [long] As Integer
             ' Implicit conversion rounds fractional text to the nearest even integer, so "2.5"
             ' gives 2 and "3.5" gives 4. Zero and negative values are then raised to 1.
-            wide = txtHSPlateWide.Text
-            [long] = txtHSPlateLong.Text
+            Try
+                wide = txtHSPlateWide.Text
+                [long] = txtHSPlateLong.Text
+            Catch ex As OverflowException
+                MsgBox("There was an error creating this component." + vbNewLine + vbNewLine + "The error was: " + ex.Message)
+                Exit Sub
+            End Try
             If wide < 1 Then
                 wide = 1
                 ' Writing the clamped value back raises TextChanged, which reruns the size warning
@@ -64,10 +69,9 @@ Partial Public Class frmBrick
         'Display the warning if the size of the plate is too large for ldraw (contained within code) 
         If (IsNumeric(txtHSPlateWide.Text) And IsNumeric(txtHSPlateLong.Text)) Then
             ' The warning rests on the stud area only. For example, 5 x 10 = 50 hides it and 6 x 9
-            ' = 54 shows it. Text beyond the Integer range, or a product beyond it, raises
-            ' OverflowException here. When either box is not numeric, the warning keeps its last
-            ' state.
-            If CInt(txtHSPlateWide.Text) * CInt(txtHSPlateLong.Text) > 50 Then
+            ' = 54 shows it. Sizes are rounded as CInt would, in Doubles so that "9e9" cannot
+            ' overflow. When either box is not numeric, the warning keeps its last state.
+            If Math.Round(CDbl(txtHSPlateWide.Text)) * Math.Round(CDbl(txtHSPlateLong.Text)) > 50 Then
                 hsPlateWarning.Visible = True
             Else
                 hsPlateWarning.Visible = False
@@ -90,7 +94,12 @@ Partial Public Class frmBrick
             Dim length As Integer
             ' Only the lower bound is enforced. A typed value above the slider's range is passed
             ' on unchanged.
-            length = txtRodLength.Text
+            Try
+                length = txtRodLength.Text
+            Catch ex As OverflowException
+                MsgBox("There was an error creating this component." + vbNewLine + vbNewLine + "The error was: " + ex.Message)
+                Exit Sub
+            End Try
             If length < 1 Then
                 length = 1
                 txtRodLength.Text = length
@@ -118,8 +127,13 @@ Partial Public Class frmBrick
             Dim smooth As Boolean
             ' Converted and clamped the same way as the plate sizes. A value below 1 becomes 1 and
             ' is written back to its box.
-            wide = txtTBrickWide.Text
-            [long] = txtTBrickLong.Text
+            Try
+                wide = txtTBrickWide.Text
+                [long] = txtTBrickLong.Text
+            Catch ex As OverflowException
+                MsgBox("There was an error creating this component." + vbNewLine + vbNewLine + "The error was: " + ex.Message)
+                Exit Sub
+            End Try
             If (wide < 1) Then
                 wide = 1
                 txtTBrickWide.Text = wide
@@ -199,7 +213,7 @@ Partial Public Class frmBrick
         'Display the warning if the size of the brick is too large for ldraw (contained within code) 
         If (IsNumeric(txtTBrickWide.Text) And IsNumeric(txtTBrickLong.Text)) Then
             ' Uses the same 50-stud area limit as the plate check, so change both together.
-            If CInt(txtTBrickWide.Text) * CInt(txtTBrickLong.Text) > 50 Then
+            If Math.Round(CDbl(txtTBrickWide.Text)) * Math.Round(CDbl(txtTBrickLong.Text)) > 50 Then
                 tBrickWarning.Visible = True
             Else
                 tBrickWarning.Visible = False

@@ -93,12 +93,17 @@ Public Class CreateTests
     End Sub
 
     <Fact>
-    Public Sub SizesThatAreNotNumericStartNothing()
+    Public Sub SizesThatAreNotNumericOrBeyondAnIntegerStartNothing()
         W.Show(F.TabPage1)
         W.Act(Sub() F.txtBrickWide.Text = "two")
         Dim text As String = Nothing
         Dim sent = W.Sent(Sub() text = W.MessageFrom(Sub() F.btnBrick.PerformClick()), 3)
         Assert.Equal("Please ensure that the length and width are numeric.", text)
+        Assert.Null(sent)
+
+        W.Act(Sub() F.txtBrickWide.Text = "9e9")
+        sent = W.Sent(Sub() text = W.MessageFrom(Sub() F.btnBrick.PerformClick()), 3)
+        Assert.StartsWith("There was an error creating this component." & vbNewLine & vbNewLine & "The error was: ", text)
         Assert.Null(sent)
     End Sub
 

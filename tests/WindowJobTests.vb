@@ -96,6 +96,8 @@ Public Class WindowJobTests
             Assert.True(W.Read(Function() p.Warning.Visible), p.Page.ToolTipText & ": keeps its state while a box is not numeric")
             W.Act(Sub() p.TxtWide.Text = "1")
             Assert.False(W.Read(Function() p.Warning.Visible), p.Page.ToolTipText & ": 1 x 1")
+            W.Act(Sub() p.TxtWide.Text = "9e9")
+            Assert.True(W.Read(Function() p.Warning.Visible), p.Page.ToolTipText & ": 9e9 x 1, beyond an Integer")
         Next
     End Sub
 
