@@ -11,7 +11,7 @@ Partial Public Class frmBrick
         lblBrick.Text = strSlideLong
     End Sub
 
-    Private Sub TrackBar1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBrickLong.Scroll
+    Private Sub TrackBrickLong_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBrickLong.Scroll
         ' Setting Text from the slider raises TextChanged, so the warning check also runs from
         ' that handler.
         txtBrickLong.Text = TrackBrickLong.Value
@@ -70,7 +70,7 @@ Partial Public Class frmBrick
     ''' Click handler for btnBrick. It checks that both sizes are numeric, clamps them to at least
     ''' 1, and launches the generator minimized.
     ''' </summary>
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrick.Click
+    Private Sub btnBrick_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrick.Click
 
         If IsNumeric(txtBrickLong.Text) = True And IsNumeric(txtBrickWide.Text) = True Then
 
@@ -179,7 +179,7 @@ Partial Public Class frmBrick
     ''' Click handler for btnSlope. It follows the same validate, clamp and launch steps as the
     ''' brick button.
     ''' </summary>
-    Private Sub Button1_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSlope.Click
+    Private Sub btnSlope_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSlope.Click
 
         If IsNumeric(txtSlopeLong.Text) = True And IsNumeric(txtSlopeWide.Text) = True Then
 

@@ -321,7 +321,7 @@ Partial Public Class frmBrick
         lblTool.Text = "Technic"
     End Sub
 
-    Private Sub ToolStripTextBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtColour_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' The dialog result is not checked. Cancelling leaves brickColor.Color as it was, so the
         ' swatch and the RGB fields keep their previous values.
         With brickColor

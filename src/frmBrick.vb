@@ -75,7 +75,7 @@ Partial Public Class frmBrick
         ' The swatch's text box takes the click itself, at its set size, where the tool strip
         ' neither sizes a hosted text box beyond its text nor passes its click on.
         txtColour.TextBox.MinimumSize = txtColour.Size
-        AddHandler txtColour.TextBox.Click, AddressOf ToolStripTextBox1_Click
+        AddHandler txtColour.TextBox.Click, AddressOf txtColour_Click
     End Sub
 
     'Form overrides dispose to clean up the component list.
