@@ -74,15 +74,15 @@ Partial Public Class frmBrick
 
         If IsNumeric(txtBrickLong.Text) = True And IsNumeric(txtBrickWide.Text) = True Then
 
-            Dim strBrickLong As Integer
-            Dim strBrickWide As Integer
+            Dim intBrickLong As Integer
+            Dim intBrickWide As Integer
             Dim blnSmooth As Boolean
 
             ' The text is known to be numeric, so the implicit conversion rounds to a whole
             ' number. "3.7" becomes 4.
             Try
-                strBrickWide = txtBrickWide.Text
-                strBrickLong = txtBrickLong.Text
+                intBrickWide = txtBrickWide.Text
+                intBrickLong = txtBrickLong.Text
             Catch ex As OverflowException
                 MsgBox("There was an error creating this component." & vbNewLine & vbNewLine & "The error was: " & ex.Message)
                 Exit Sub
@@ -91,14 +91,14 @@ Partial Public Class frmBrick
             ' Zero or negative sizes are raised to 1. The corrected value is written back so the
             ' box matches what is sent. That write also raises TextChanged, which re-checks the
             ' warning.
-            If strBrickWide < 1 Then
-                strBrickWide = 1
-                txtBrickWide.Text = strBrickWide
+            If intBrickWide < 1 Then
+                intBrickWide = 1
+                txtBrickWide.Text = intBrickWide
             End If
 
-            If strBrickLong < 1 Then
-                strBrickLong = 1
-                txtBrickLong.Text = strBrickLong
+            If intBrickLong < 1 Then
+                intBrickLong = 1
+                txtBrickLong.Text = intBrickLong
             End If
 
             ' Booleans join the command string as "True" or "False".
@@ -115,7 +115,7 @@ Partial Public Class frmBrick
                 ' The brick command passes width before length, then "true" for a full-height
                 ' brick, then the smooth flag, then the colour. Slopes pass length first, so the
                 ' orders differ between commands.
-                Shell("pbce.exe brick " & strBrickWide & " " & strBrickLong & " true " & blnSmooth & " " & red & " " & green & " " & blue, AppWinStyle.MinimizedFocus)
+                Shell("pbce.exe brick " & intBrickWide & " " & intBrickLong & " true " & blnSmooth & " " & red & " " & green & " " & blue, AppWinStyle.MinimizedFocus)
             Catch ex As Exception
                 MsgBox("There was an error creating this component." & vbNewLine & vbNewLine & "The error was: " & ex.Message)
             End Try
@@ -183,31 +183,31 @@ Partial Public Class frmBrick
 
         If IsNumeric(txtSlopeLong.Text) = True And IsNumeric(txtSlopeWide.Text) = True Then
 
-            Dim strSlopeLength As Integer
-            Dim strSlopeWidth As Integer
+            Dim intSlopeLength As Integer
+            Dim intSlopeWidth As Integer
 
             Try
-                strSlopeWidth = txtSlopeWide.Text
-                strSlopeLength = txtSlopeLong.Text
+                intSlopeWidth = txtSlopeWide.Text
+                intSlopeLength = txtSlopeLong.Text
             Catch ex As OverflowException
                 MsgBox("There was an error creating this component." & vbNewLine & vbNewLine & "The error was: " & ex.Message)
                 Exit Sub
             End Try
 
-            If strSlopeWidth < 1 Then
-                strSlopeWidth = 1
-                txtSlopeWide.Text = strSlopeWidth
+            If intSlopeWidth < 1 Then
+                intSlopeWidth = 1
+                txtSlopeWide.Text = intSlopeWidth
             End If
 
-            If strSlopeLength < 1 Then
-                strSlopeLength = 1
-                txtSlopeLong.Text = strSlopeLength
+            If intSlopeLength < 1 Then
+                intSlopeLength = 1
+                txtSlopeLong.Text = intSlopeLength
             End If
 
             Try
                 ' The slope command takes length before width, the reverse of the brick command,
                 ' and has no smooth flag.
-                Shell("pbce.exe slope " & strSlopeLength & " " & strSlopeWidth & " " & red & " " & green & " " & blue, AppWinStyle.MinimizedFocus)
+                Shell("pbce.exe slope " & intSlopeLength & " " & intSlopeWidth & " " & red & " " & green & " " & blue, AppWinStyle.MinimizedFocus)
             Catch ex As Exception
                 MsgBox("There was an error creating this component." & vbNewLine & vbNewLine & "The error was: " & ex.Message)
             End Try
@@ -227,30 +227,30 @@ Partial Public Class frmBrick
 
         If IsNumeric(txtInvSlopeLong.Text) = True And IsNumeric(txtInvSlopeWide.Text) = True Then
 
-            Dim strSlopeLength As Integer
-            Dim strSlopeWidth As Integer
+            Dim intSlopeLength As Integer
+            Dim intSlopeWidth As Integer
 
             Try
-                strSlopeWidth = txtInvSlopeWide.Text
-                strSlopeLength = txtInvSlopeLong.Text
+                intSlopeWidth = txtInvSlopeWide.Text
+                intSlopeLength = txtInvSlopeLong.Text
             Catch ex As OverflowException
                 MsgBox("There was an error creating this component." & vbNewLine & vbNewLine & "The error was: " & ex.Message)
                 Exit Sub
             End Try
 
-            If strSlopeWidth < 1 Then
-                strSlopeWidth = 1
-                txtInvSlopeWide.Text = strSlopeWidth
+            If intSlopeWidth < 1 Then
+                intSlopeWidth = 1
+                txtInvSlopeWide.Text = intSlopeWidth
             End If
 
-            If strSlopeLength < 1 Then
-                strSlopeLength = 1
-                txtInvSlopeLong.Text = strSlopeLength
+            If intSlopeLength < 1 Then
+                intSlopeLength = 1
+                txtInvSlopeLong.Text = intSlopeLength
             End If
 
             Try
                 ' Inverted slopes use the same argument order as slopes: length, width, colour.
-                Shell("pbce.exe invslope " & strSlopeLength & " " & strSlopeWidth & " " & red & " " & green & " " & blue, AppWinStyle.MinimizedFocus)
+                Shell("pbce.exe invslope " & intSlopeLength & " " & intSlopeWidth & " " & red & " " & green & " " & blue, AppWinStyle.MinimizedFocus)
             Catch ex As Exception
                 MsgBox("There was an error creating this component." & vbNewLine & vbNewLine & "The error was: " & ex.Message)
             End Try
@@ -315,26 +315,26 @@ Partial Public Class frmBrick
     Private Sub btnPlate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPlate.Click
         If IsNumeric(txtPlateLong.Text) = True And IsNumeric(txtPlateWide.Text) = True Then
 
-            Dim strPlateLong As Integer
-            Dim strPlateWide As Integer
+            Dim intPlateLong As Integer
+            Dim intPlateWide As Integer
             Dim blnSmooth As Boolean
 
             Try
-                strPlateWide = txtPlateWide.Text
-                strPlateLong = txtPlateLong.Text
+                intPlateWide = txtPlateWide.Text
+                intPlateLong = txtPlateLong.Text
             Catch ex As OverflowException
                 MsgBox("There was an error creating this component." & vbNewLine & vbNewLine & "The error was: " & ex.Message)
                 Exit Sub
             End Try
 
-            If strPlateWide < 1 Then
-                strPlateWide = 1
-                txtPlateWide.Text = strPlateWide
+            If intPlateWide < 1 Then
+                intPlateWide = 1
+                txtPlateWide.Text = intPlateWide
             End If
 
-            If strPlateLong < 1 Then
-                strPlateLong = 1
-                txtPlateLong.Text = strPlateLong
+            If intPlateLong < 1 Then
+                intPlateLong = 1
+                txtPlateLong.Text = intPlateLong
             End If
 
             ' Plates have their own smooth checkbox, separate from chkSmooth on the brick tab.
@@ -347,7 +347,7 @@ Partial Public Class frmBrick
             Try
                 ' Plates reuse the "brick" command with "false" in the third position, in the same
                 ' width, length, smooth, colour order as bricks.
-                Shell("pbce.exe brick " & strPlateWide & " " & strPlateLong & " false " & blnSmooth & " " & red & " " & green & " " & blue, AppWinStyle.MinimizedFocus)
+                Shell("pbce.exe brick " & intPlateWide & " " & intPlateLong & " false " & blnSmooth & " " & red & " " & green & " " & blue, AppWinStyle.MinimizedFocus)
             Catch ex As Exception
                 MsgBox("There was an error creating this component." & vbNewLine & vbNewLine & "The error was: " & ex.Message)
             End Try
