@@ -133,7 +133,7 @@ Partial Class frmBrick
         Me.Label30 = New System.Windows.Forms.Label
         Me.GroupBox26 = New System.Windows.Forms.GroupBox
         Me.Label7 = New System.Windows.Forms.Label
-        Me.Button6 = New System.Windows.Forms.Button
+        Me.btnHalfSnapConn = New System.Windows.Forms.Button
         Me.TabPage15 = New System.Windows.Forms.TabPage
         Me.Label31 = New System.Windows.Forms.Label
         Me.GroupBox25 = New System.Windows.Forms.GroupBox
@@ -141,7 +141,7 @@ Partial Class frmBrick
         Me.btnRodConn = New System.Windows.Forms.Button
         Me.Label3 = New System.Windows.Forms.Label
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip
-        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripLabel
+        Me.lblToolSet = New System.Windows.Forms.ToolStripLabel
         Me.ToolStripButton2 = New System.Windows.Forms.ToolStripButton
         Me.ToolStripButton3 = New System.Windows.Forms.ToolStripButton
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
@@ -1659,7 +1659,7 @@ Partial Class frmBrick
         '
         Me.TabPage14.Controls.Add(Me.Label30)
         Me.TabPage14.Controls.Add(Me.GroupBox26)
-        Me.TabPage14.Controls.Add(Me.Button6)
+        Me.TabPage14.Controls.Add(Me.btnHalfSnapConn)
         Me.TabPage14.ImageIndex = 4
         Me.TabPage14.Location = New System.Drawing.Point(4, 57)
         Me.TabPage14.Name = "TabPage14"
@@ -1701,17 +1701,17 @@ Partial Class frmBrick
         Me.Label7.Text = "This component is of a fixed size and does not have any adjustable parameters."
         Me.Label7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'Button6
+        'btnHalfSnapConn
         '
-        Me.Button6.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.Button6.Image = CType(resources.GetObject("Button6.Image"), System.Drawing.Image)
-        Me.Button6.Location = New System.Drawing.Point(571, 210)
-        Me.Button6.Name = "Button6"
-        Me.Button6.Size = New System.Drawing.Size(126, 68)
-        Me.Button6.TabIndex = 13
-        Me.Button6.Text = "Create Half Snap Connector"
-        Me.Button6.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
-        Me.Button6.UseVisualStyleBackColor = True
+        Me.btnHalfSnapConn.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.btnHalfSnapConn.Image = CType(resources.GetObject("btnHalfSnapConn.Image"), System.Drawing.Image)
+        Me.btnHalfSnapConn.Location = New System.Drawing.Point(571, 210)
+        Me.btnHalfSnapConn.Name = "btnHalfSnapConn"
+        Me.btnHalfSnapConn.Size = New System.Drawing.Size(126, 68)
+        Me.btnHalfSnapConn.TabIndex = 13
+        Me.btnHalfSnapConn.Text = "Create Half Snap Connector"
+        Me.btnHalfSnapConn.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.btnHalfSnapConn.UseVisualStyleBackColor = True
         '
         'TabPage15
         '
@@ -1783,7 +1783,7 @@ Partial Class frmBrick
         'ToolStrip1
         '
         Me.ToolStrip1.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton1, Me.ToolStripButton2, Me.ToolStripButton3, Me.ToolStripSeparator1, Me.ToolStripLabel1, Me.txtColour})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.lblToolSet, Me.ToolStripButton2, Me.ToolStripButton3, Me.ToolStripSeparator1, Me.ToolStripLabel1, Me.txtColour})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 24)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
@@ -1791,15 +1791,15 @@ Partial Class frmBrick
         Me.ToolStrip1.TabIndex = 8
         Me.ToolStrip1.Text = "ToolStrip1"
         '
-        'ToolStripButton1
+        'lblToolSet
         '
-        Me.ToolStripButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripButton1.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ToolStripButton1.Image = CType(resources.GetObject("ToolStripButton1.Image"), System.Drawing.Image)
-        Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton1.Name = "ToolStripButton1"
-        Me.ToolStripButton1.Size = New System.Drawing.Size(94, 22)
-        Me.ToolStripButton1.Text = "Select Tool Set:"
+        Me.lblToolSet.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.lblToolSet.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblToolSet.Image = CType(resources.GetObject("lblToolSet.Image"), System.Drawing.Image)
+        Me.lblToolSet.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.lblToolSet.Name = "lblToolSet"
+        Me.lblToolSet.Size = New System.Drawing.Size(94, 22)
+        Me.lblToolSet.Text = "Select Tool Set:"
         '
         'ToolStripButton2
         '

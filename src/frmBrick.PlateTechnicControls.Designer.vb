@@ -34,7 +34,7 @@ Partial Class frmBrick
     Friend WithEvents btnSnapAxle As System.Windows.Forms.Button
     Friend WithEvents GroupBox26 As System.Windows.Forms.GroupBox
     Friend WithEvents Label7 As System.Windows.Forms.Label
-    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents btnHalfSnapConn As System.Windows.Forms.Button
     Friend WithEvents GroupBox25 As System.Windows.Forms.GroupBox
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents btnRodConn As System.Windows.Forms.Button

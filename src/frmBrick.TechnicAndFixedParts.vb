@@ -273,7 +273,7 @@ Partial Public Class frmBrick
         End Try
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+    Private Sub btnHalfSnapConn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHalfSnapConn.Click
         'Try to execute code, and catch exceptions.
         Try
             Shell("pbce.exe tHSConn " & red & " " & green & " " & blue, AppWinStyle.MinimizedFocus, False)

@@ -8,11 +8,7 @@ Partial Public Class frmBrick
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
     Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
-    ''' <summary>
-    ''' This is declared as a ToolStripLabel, not a ToolStripButton, so button-only members such as
-    ''' Checked are not available on it.
-    ''' </summary>
-    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents lblToolSet As System.Windows.Forms.ToolStripLabel
     ''' <summary>
     ''' There is one warning label per sized part, matching the six pairs of size text boxes from
     ''' brick through T-brick.

@@ -74,7 +74,7 @@ Public Class CreateTests
         Assert.Equal("multilight 255 0 0", Create(F.TabPage9, F.btnMultiLight))
         Assert.Equal("tSConn 255 0 0", Create(F.TabPage12, F.btnSnapConn))
         Assert.Equal("tSnapAxel 255 0 0", Create(F.TabPage13, F.btnSnapAxle))
-        Assert.Equal("tHSConn 255 0 0", Create(F.TabPage14, F.Button6))
+        Assert.Equal("tHSConn 255 0 0", Create(F.TabPage14, F.btnHalfSnapConn))
         Assert.Equal("tRodSpacer 255 0 0", Create(F.TabPage15, F.btnRodConn))
     End Sub
 
