@@ -1,10 +1,6 @@
 Partial Public Class frmBrick
     Inherits System.Windows.Forms.Form
 
-    'Var to store the rgb values of the colour so we can use them on the component creation windows
-
-    'Variables for smooth, studs wide and studs long
-
     Private Sub btnHSPlate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHSPlate.Click
         'Check if both textboxes are numeric,and if so, checks that none are less than 1.
         'If any values are less than one, sets them to 1.
@@ -36,8 +32,7 @@ Partial Public Class frmBrick
                 ' Arguments are separated by spaces and read by position: part type, wide, long,
                 ' then red, green and blue. Shell returns without waiting, so only a failure to
                 ' start pbce.exe reaches the Catch. Errors inside the generator are not reported
-                ' here. red, green and blue stay 0 until a colour is picked, so earlier parts are
-                ' sent 0 0 0.
+                ' here. Until a colour is picked, the parts are sent red: 255 0 0.
                 Shell("pbce.exe hsplate " & wide & " " & [long] & " " & red & " " & green & " " & blue, AppWinStyle.MinimizedFocus, False)
                 'If there's an exception then display an error message
             Catch ex As Exception
@@ -168,7 +163,7 @@ Partial Public Class frmBrick
     End Sub
 
     Private Sub TrackTBrickLong_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackTBrickLong.MouseHover
-        lblTBrick.Text = "Use the 'Studs Long' slider to specify how many studs long the brick should be."
+        lblTBrick.Text = strSlideLong
     End Sub
 
     Private Sub TrackTBrickLong_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackTBrickLong.Scroll
